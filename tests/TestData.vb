@@ -1,0 +1,31 @@
+' The forms run on one thread at a time, as they do in the programs.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+Module TestData
+
+    ' Makes a fresh folder holding copies of the shipped database files the working directory,
+    ' as the programs' start commands do, and returns it.
+    Function UseDataCopy() As String
+        Dim folder As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+        Directory.CreateDirectory(folder)
+        For Each database As String In Directory.GetFiles(AppDomain.CurrentDomain.BaseDirectory, "*.mdb")
+            File.Copy(database, Path.Combine(folder, Path.GetFileName(database)))
+        Next
+        Environment.CurrentDirectory = folder
+        Return folder
+    End Function
+
+    Sub Press(ByVal form As Form, ByVal button As String)
+        CType(form.Controls(button), Button).PerformClick()
+    End Sub
+
+    Function TextOf(ByVal form As Form, ByVal box As String) As String
+        Return form.Controls(box).Text
+    End Function
+
+    ' The rows a grid shows, through the same binding the grid reads.
+    Function RowsShown(ByVal grid As DataGrid) As Integer
+        Return grid.BindingContext(grid.DataSource, grid.DataMember).Count
+    End Function
+
+End Module
