@@ -31,6 +31,18 @@ Public Class TwogridsTests
             donors.CurrentCell = New DataGridCell(2, 0)
             Press(form, "btnProcess")
             Assert.Equal(0, RowsShown(donations))
+            ' Any cell of the donor's row will do, and typed apostrophes stay inside the filter.
+            donors(1, 1) = "Carl O'Hersey"
+            donors.CurrentCell = New DataGridCell(1, 1)
+            Press(form, "btnProcess")
+            Assert.Equal(2, RowsShown(donations))
+            donors(2, 0) = "33'333"
+            donors.CurrentCell = New DataGridCell(2, 0)
+            Press(form, "btnProcess")
+            Assert.Equal(0, RowsShown(donations))
+            donors.CurrentCell = New DataGridCell(4, 1)
+            Press(form, "btnProcess")
+            Assert.Equal(0, RowsShown(donations))
         End Using
     End Sub
 

@@ -54,10 +54,11 @@ Public Class frm2grids
         Dim str As String, sqlWhere As String
         Dim ViewOrderDetails As DataView
 
-        ' Reads whichever cell is current, so the filter matches donor IDs only when that cell is
-        ' in the DIdno column.
-        str = CStr(grdDonor(grdDonor.CurrentCell))
-        sqlWhere = "DIdno = '" & str & "'"
+        ' Reads the DIdno cell of the current row, whichever of its cells is current; the empty
+        ' new row gives "". Apostrophes are doubled so they cannot end the quoted literal in the
+        ' filter expression.
+        str = grdDonor(grdDonor.CurrentCell.RowNumber, 0).ToString()
+        sqlWhere = "DIdno = '" & str.Replace("'", "''") & "'"
 
         ' Filters rows already loaded, without querying the database again.
         ViewOrderDetails = New DataView(donorDS.Tables("Donation2000"), _
