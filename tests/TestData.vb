@@ -3,8 +3,8 @@
 
 Module TestData
 
-    ' Makes a fresh folder holding copies of the shipped database files the working directory,
-    ' as the programs' start commands do, and returns it.
+    ' Makes a fresh folder holding copies of the shipped database files, makes it the working
+    ' directory, as the programs' start commands do, and returns it.
     Function UseDataCopy() As String
         Dim folder As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
         Directory.CreateDirectory(folder)
