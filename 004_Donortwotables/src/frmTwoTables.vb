@@ -38,14 +38,14 @@ Public Class frmTwoTables
         sqlDonation = "Select DIdno, DDriveNo, DDateCont, DAmtCont from " & _
         "Donation2000 order by DIdno"
 
-        Dim okDonorAdapter As New OleDbDataAdapter(sqlDonor, conDonorDB)
-        Dim okDonationAdapter As New OleDbDataAdapter(sqlDonation, conDonorDB)
+        Dim donorAdapter As New OleDbDataAdapter(sqlDonor, conDonorDB)
+        Dim donationAdapter As New OleDbDataAdapter(sqlDonation, conDonorDB)
 
 
         ' Donor2000 must be filled first, because FillTextBoxes reads Tables(0) and expects the
         ' donor table there.
-        okDonorAdapter.Fill(donorDS, "Donor2000")
-        okDonationAdapter.Fill(donorDS, "Donation2000")
+        donorAdapter.Fill(donorDS, "Donor2000")
+        donationAdapter.Fill(donorDS, "Donation2000")
 
         FillTextBoxes()
 
@@ -54,9 +54,9 @@ Public Class frmTwoTables
         dgdDonation.DataSource = donorDS.Tables("Donation2000")
 
         'Removes adapters from memory.
-        okDonorAdapter.Dispose()
+        donorAdapter.Dispose()
 
-        okDonationAdapter.Dispose()
+        donationAdapter.Dispose()
 
     End Sub
 
@@ -84,16 +84,16 @@ Public Class frmTwoTables
     Private Sub btnMatch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMatch.Click
 
         Dim filterstring As String
-        Dim okDonationView As DataView
+        Dim donationView As DataView
 
         ' Apostrophes are doubled so an ID containing ' cannot end the quoted literal in the
         ' filter expression.
         filterstring = "DIdno = '" & txtDIdno.Text.Replace("'", "''") & "'"
 
-        okDonationView = New DataView(donorDS.Tables("Donation2000"), _
+        donationView = New DataView(donorDS.Tables("Donation2000"), _
         filterstring, "DIdno", DataViewRowState.CurrentRows)
 
-        dgdDonation.DataSource = okDonationView
+        dgdDonation.DataSource = donationView
 
     End Sub
 
