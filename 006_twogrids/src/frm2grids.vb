@@ -52,7 +52,7 @@ Public Class frm2grids
     Private Sub btnProcess_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnProcess.Click
 
         Dim str As String, sqlWhere As String
-        Dim ViewOrderDetails As DataView
+        Dim donationView As DataView
 
         ' Reads the DIdno cell of the current row, whichever of its cells is current; the empty
         ' new row gives "". Apostrophes are doubled so they cannot end the quoted literal in the
@@ -61,10 +61,10 @@ Public Class frm2grids
         sqlWhere = "DIdno = '" & str.Replace("'", "''") & "'"
 
         ' Filters rows already loaded, without querying the database again.
-        ViewOrderDetails = New DataView(donorDS.Tables("Donation2000"), _
+        donationView = New DataView(donorDS.Tables("Donation2000"), _
                sqlWhere, "DIdno", DataViewRowState.CurrentRows)
 
-        grdDonation.DataSource = ViewOrderDetails
+        grdDonation.DataSource = donationView
 
     End Sub
 
