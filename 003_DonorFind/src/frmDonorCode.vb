@@ -32,7 +32,7 @@ Public Class frmDonorCode
     End Sub
 
     Private Sub btnReadNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReadNext.Click
-        ' With 3 rows, index 2 wraps to 0.
+        ' After the last donor, Read Next wraps to the first.
         If rowIndx < donorDT.Rows.Count - 1 Then
             rowIndx = rowIndx + 1
             FillTextBoxes()
