@@ -38,15 +38,10 @@ Public Class DonorFindTests
 
     ' Types the answer into the next Search box that InputBox shows, and presses OK.
     Private Sub AnswerSearch(ByVal answer As String)
-        Dim handler As EventHandler = Nothing
-        handler = Sub(sender, e)
-                      Dim box As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Text = "Search")
-                      If box Is Nothing Then Return
-                      RemoveHandler Application.Idle, handler
-                      box.Controls.OfType(Of TextBox)().Single().Text = answer
-                      box.Controls.OfType(Of Button)().Single(Function(b) b.Text = "OK").PerformClick()
-                  End Sub
-        AddHandler Application.Idle, handler
+        WhenOpen(Function(f) f.Text = "Search", Sub(box)
+                                                    box.Controls.OfType(Of TextBox)().Single().Text = answer
+                                                    box.Controls.OfType(Of Button)().Single(Function(b) b.Text = "OK").PerformClick()
+                                                End Sub)
     End Sub
 
 End Class

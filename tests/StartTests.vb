@@ -7,15 +7,10 @@ Public Class StartTests
         For Each formType As Type In {GetType(TestADOtextbox.frmADOtext), GetType(DonorFind.frmDonorCode),
                                       GetType(Donortwotables.frmTwoTables), GetType(SQLdiffcode.frmSQLdiff), GetType(twogrids.frm2grids)}
             Dim opened As Boolean = False
-            Dim handler As EventHandler = Nothing
-            handler = Sub(sender, e)
-                          Dim form As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.GetType() Is formType)
-                          If form Is Nothing Then Return
-                          RemoveHandler Application.Idle, handler
-                          opened = form.Visible
-                          form.Close()
-                      End Sub
-            AddHandler Application.Idle, handler
+            WhenOpen(Function(f) f.GetType() Is formType, Sub(form)
+                                                              opened = form.Visible
+                                                              form.Close()
+                                                          End Sub)
             Dim main As Reflection.MethodInfo = formType.Assembly.EntryPoint
             main.Invoke(Nothing, If(main.GetParameters().Length = 0, Nothing, {New String() {}}))
             Assert.True(opened, formType.Name)

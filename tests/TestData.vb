@@ -23,6 +23,18 @@ Module TestData
         Return form.Controls(box).Text
     End Function
 
+    ' Once the message loop idles with a wanted form open, runs act on it, one time only.
+    Sub WhenOpen(ByVal isWanted As Func(Of Form, Boolean), ByVal act As Action(Of Form))
+        Dim handler As EventHandler = Nothing
+        handler = Sub(sender, e)
+                      Dim form As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(isWanted)
+                      If form Is Nothing Then Return
+                      RemoveHandler Application.Idle, handler
+                      act(form)
+                  End Sub
+        AddHandler Application.Idle, handler
+    End Sub
+
     ' The rows a grid shows, through the same binding the grid reads.
     Function RowsShown(ByVal grid As DataGrid) As Integer
         Return grid.BindingContext(grid.DataSource, grid.DataMember).Count
